@@ -497,4 +497,978 @@ Namespace ShipmentService44
             Return CType(Me,FenmeTo.ShipmentService44.ShipmentService_4_4).storeOrdersAsync(inValue)
         End Function
     End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, Namespace:="http://dpd.com/common/service/types/ShipmentService/4.4")>  _
+    Partial Public Class storeOrders
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        Private printOptionsField As printOptions
+
+        Private orderField As shipmentServiceData()
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property printOptions() As printOptions
+            Get
+                Return Me.printOptionsField
+            End Get
+            Set
+                Me.printOptionsField = value
+                Me.RaisePropertyChanged("printOptions")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute("order", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property order() As shipmentServiceData()
+            Get
+                Return Me.orderField
+            End Get
+            Set
+                Me.orderField = value
+                Me.RaisePropertyChanged("order")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://dpd.com/common/service/types/ShipmentService/4.4")>  _
+    Partial Public Class printOptions
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        Private printOptionField As printOption()
+
+        Private splitByParcelField As Boolean
+
+        <System.Xml.Serialization.XmlElementAttribute("printOption", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property printOption() As printOption()
+            Get
+                Return Me.printOptionField
+            End Get
+            Set
+                Me.printOptionField = value
+                Me.RaisePropertyChanged("printOption")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property splitByParcel() As Boolean
+            Get
+                Return Me.splitByParcelField
+            End Get
+            Set
+                Me.splitByParcelField = value
+                Me.RaisePropertyChanged("splitByParcel")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://dpd.com/common/service/types/ShipmentService/4.4")>  _
+    Partial Public Class printOption
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        Private outputFormatField As OutputFormatType
+
+        Private paperFormatField As printOptionPaperFormat
+
+        Private paperFormatFieldSpecified As Boolean
+
+        Private startPositionField As startPosition
+
+        Private startPositionFieldSpecified As Boolean
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property outputFormat() As OutputFormatType
+            Get
+                Return Me.outputFormatField
+            End Get
+            Set
+                Me.outputFormatField = value
+                Me.RaisePropertyChanged("outputFormat")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property paperFormat() As printOptionPaperFormat
+            Get
+                Return Me.paperFormatField
+            End Get
+            Set
+                Me.paperFormatField = value
+                Me.RaisePropertyChanged("paperFormat")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property paperFormatSpecified() As Boolean
+            Get
+                Return Me.paperFormatFieldSpecified
+            End Get
+            Set
+                Me.paperFormatFieldSpecified = value
+                Me.RaisePropertyChanged("paperFormatSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property startPosition() As startPosition
+            Get
+                Return Me.startPositionField
+            End Get
+            Set
+                Me.startPositionField = value
+                Me.RaisePropertyChanged("startPosition")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property startPositionSpecified() As Boolean
+            Get
+                Return Me.startPositionFieldSpecified
+            End Get
+            Set
+                Me.startPositionFieldSpecified = value
+                Me.RaisePropertyChanged("startPositionSpecified")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://dpd.com/common/service/types/ShipmentService/4.4")>  _
+    Partial Public Class shipmentServiceData
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        Private generalShipmentDataField As generalShipmentData
+
+        Private parcelsField As parcel()
+
+        Private productAndServiceDataField As productAndServiceData
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property generalShipmentData() As generalShipmentData
+            Get
+                Return Me.generalShipmentDataField
+            End Get
+            Set
+                Me.generalShipmentDataField = value
+                Me.RaisePropertyChanged("generalShipmentData")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute("parcels", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property parcels() As parcel()
+            Get
+                Return Me.parcelsField
+            End Get
+            Set
+                Me.parcelsField = value
+                Me.RaisePropertyChanged("parcels")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property productAndServiceData() As productAndServiceData
+            Get
+                Return Me.productAndServiceDataField
+            End Get
+            Set
+                Me.productAndServiceDataField = value
+                Me.RaisePropertyChanged("productAndServiceData")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://dpd.com/common/service/types/ShipmentService/4.4")>  _
+    Partial Public Class generalShipmentData
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        Private mpsCustomerReferenceNumber1Field As String
+
+        Private mpsCustomerReferenceNumber2Field As String
+
+        Private identificationNumberField As String
+
+        Private sendingDepotField As String
+
+        Private productField As generalShipmentDataProduct
+
+        Private mpsWeightField As Long
+
+        Private mpsWeightFieldSpecified As Boolean
+
+        Private senderField As addressWithType
+
+        Private recipientField As addressWithType
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property mpsCustomerReferenceNumber1() As String
+            Get
+                Return Me.mpsCustomerReferenceNumber1Field
+            End Get
+            Set
+                Me.mpsCustomerReferenceNumber1Field = value
+                Me.RaisePropertyChanged("mpsCustomerReferenceNumber1")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property mpsCustomerReferenceNumber2() As String
+            Get
+                Return Me.mpsCustomerReferenceNumber2Field
+            End Get
+            Set
+                Me.mpsCustomerReferenceNumber2Field = value
+                Me.RaisePropertyChanged("mpsCustomerReferenceNumber2")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property identificationNumber() As String
+            Get
+                Return Me.identificationNumberField
+            End Get
+            Set
+                Me.identificationNumberField = value
+                Me.RaisePropertyChanged("identificationNumber")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property sendingDepot() As String
+            Get
+                Return Me.sendingDepotField
+            End Get
+            Set
+                Me.sendingDepotField = value
+                Me.RaisePropertyChanged("sendingDepot")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=4)>  _
+        Public Property product() As generalShipmentDataProduct
+            Get
+                Return Me.productField
+            End Get
+            Set
+                Me.productField = value
+                Me.RaisePropertyChanged("product")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=5)>  _
+        Public Property mpsWeight() As Long
+            Get
+                Return Me.mpsWeightField
+            End Get
+            Set
+                Me.mpsWeightField = value
+                Me.RaisePropertyChanged("mpsWeight")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property mpsWeightSpecified() As Boolean
+            Get
+                Return Me.mpsWeightFieldSpecified
+            End Get
+            Set
+                Me.mpsWeightFieldSpecified = value
+                Me.RaisePropertyChanged("mpsWeightSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=6)>  _
+        Public Property sender() As addressWithType
+            Get
+                Return Me.senderField
+            End Get
+            Set
+                Me.senderField = value
+                Me.RaisePropertyChanged("sender")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=7)>  _
+        Public Property recipient() As addressWithType
+            Get
+                Return Me.recipientField
+            End Get
+            Set
+                Me.recipientField = value
+                Me.RaisePropertyChanged("recipient")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://dpd.com/common/service/types/ShipmentService/4.4")>  _
+    Partial Public Class address
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        Private name1Field As String
+
+        Private streetField As String
+
+        Private stateField As String
+
+        Private countryField As String
+
+        Private zipCodeField As String
+
+        Private cityField As String
+
+        Private customerNumberField As String
+
+        Private contactField As String
+
+        Private phoneField As String
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property name1() As String
+            Get
+                Return Me.name1Field
+            End Get
+            Set
+                Me.name1Field = value
+                Me.RaisePropertyChanged("name1")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property street() As String
+            Get
+                Return Me.streetField
+            End Get
+            Set
+                Me.streetField = value
+                Me.RaisePropertyChanged("street")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property state() As String
+            Get
+                Return Me.stateField
+            End Get
+            Set
+                Me.stateField = value
+                Me.RaisePropertyChanged("state")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property country() As String
+            Get
+                Return Me.countryField
+            End Get
+            Set
+                Me.countryField = value
+                Me.RaisePropertyChanged("country")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=4)>  _
+        Public Property zipCode() As String
+            Get
+                Return Me.zipCodeField
+            End Get
+            Set
+                Me.zipCodeField = value
+                Me.RaisePropertyChanged("zipCode")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=5)>  _
+        Public Property city() As String
+            Get
+                Return Me.cityField
+            End Get
+            Set
+                Me.cityField = value
+                Me.RaisePropertyChanged("city")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=6)>  _
+        Public Property customerNumber() As String
+            Get
+                Return Me.customerNumberField
+            End Get
+            Set
+                Me.customerNumberField = value
+                Me.RaisePropertyChanged("customerNumber")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=7)>  _
+        Public Property contact() As String
+            Get
+                Return Me.contactField
+            End Get
+            Set
+                Me.contactField = value
+                Me.RaisePropertyChanged("contact")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=8)>  _
+        Public Property phone() As String
+            Get
+                Return Me.phoneField
+            End Get
+            Set
+                Me.phoneField = value
+                Me.RaisePropertyChanged("phone")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://dpd.com/common/service/types/ShipmentService/4.4")>  _
+    Partial Public Class addressWithType
+        Inherits address
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://dpd.com/common/service/types/ShipmentService/4.4")>  _
+    Partial Public Class parcel
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        Private customerReferenceNumber1Field As String
+
+        Private customerReferenceNumber2Field As String
+
+        Private weightField As Long
+
+        Private weightFieldSpecified As Boolean
+
+        Private contentField As String
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property customerReferenceNumber1() As String
+            Get
+                Return Me.customerReferenceNumber1Field
+            End Get
+            Set
+                Me.customerReferenceNumber1Field = value
+                Me.RaisePropertyChanged("customerReferenceNumber1")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property customerReferenceNumber2() As String
+            Get
+                Return Me.customerReferenceNumber2Field
+            End Get
+            Set
+                Me.customerReferenceNumber2Field = value
+                Me.RaisePropertyChanged("customerReferenceNumber2")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property weight() As Long
+            Get
+                Return Me.weightField
+            End Get
+            Set
+                Me.weightField = value
+                Me.RaisePropertyChanged("weight")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property weightSpecified() As Boolean
+            Get
+                Return Me.weightFieldSpecified
+            End Get
+            Set
+                Me.weightFieldSpecified = value
+                Me.RaisePropertyChanged("weightSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property content() As String
+            Get
+                Return Me.contentField
+            End Get
+            Set
+                Me.contentField = value
+                Me.RaisePropertyChanged("content")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://dpd.com/common/service/types/ShipmentService/4.4")>  _
+    Partial Public Class productAndServiceData
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        Private orderTypeField As productAndServiceDataOrderType
+
+        Private pickupField As pickup
+
+        Private predictField As notification
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property orderType() As productAndServiceDataOrderType
+            Get
+                Return Me.orderTypeField
+            End Get
+            Set
+                Me.orderTypeField = value
+                Me.RaisePropertyChanged("orderType")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property pickup() As pickup
+            Get
+                Return Me.pickupField
+            End Get
+            Set
+                Me.pickupField = value
+                Me.RaisePropertyChanged("pickup")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property predict() As notification
+            Get
+                Return Me.predictField
+            End Get
+            Set
+                Me.predictField = value
+                Me.RaisePropertyChanged("predict")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://dpd.com/common/service/types/ShipmentService/4.4")>  _
+    Partial Public Class pickup
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        Private tourField As Integer
+
+        Private tourFieldSpecified As Boolean
+
+        Private quantityField As Integer
+
+        Private quantityFieldSpecified As Boolean
+
+        Private dateField As Integer
+
+        Private dateFieldSpecified As Boolean
+
+        Private fromTime1Field As String
+
+        Private toTime1Field As String
+
+        Private extraPickupField As Boolean
+
+        Private extraPickupFieldSpecified As Boolean
+
+        Private collectionRequestAddressField As address
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property tour() As Integer
+            Get
+                Return Me.tourField
+            End Get
+            Set
+                Me.tourField = value
+                Me.RaisePropertyChanged("tour")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property tourSpecified() As Boolean
+            Get
+                Return Me.tourFieldSpecified
+            End Get
+            Set
+                Me.tourFieldSpecified = value
+                Me.RaisePropertyChanged("tourSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property quantity() As Integer
+            Get
+                Return Me.quantityField
+            End Get
+            Set
+                Me.quantityField = value
+                Me.RaisePropertyChanged("quantity")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property quantitySpecified() As Boolean
+            Get
+                Return Me.quantityFieldSpecified
+            End Get
+            Set
+                Me.quantityFieldSpecified = value
+                Me.RaisePropertyChanged("quantitySpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property [date]() As Integer
+            Get
+                Return Me.dateField
+            End Get
+            Set
+                Me.dateField = value
+                Me.RaisePropertyChanged("date")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property dateSpecified() As Boolean
+            Get
+                Return Me.dateFieldSpecified
+            End Get
+            Set
+                Me.dateFieldSpecified = value
+                Me.RaisePropertyChanged("dateSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property fromTime1() As String
+            Get
+                Return Me.fromTime1Field
+            End Get
+            Set
+                Me.fromTime1Field = value
+                Me.RaisePropertyChanged("fromTime1")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=4)>  _
+        Public Property toTime1() As String
+            Get
+                Return Me.toTime1Field
+            End Get
+            Set
+                Me.toTime1Field = value
+                Me.RaisePropertyChanged("toTime1")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=5)>  _
+        Public Property extraPickup() As Boolean
+            Get
+                Return Me.extraPickupField
+            End Get
+            Set
+                Me.extraPickupField = value
+                Me.RaisePropertyChanged("extraPickup")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property extraPickupSpecified() As Boolean
+            Get
+                Return Me.extraPickupFieldSpecified
+            End Get
+            Set
+                Me.extraPickupFieldSpecified = value
+                Me.RaisePropertyChanged("extraPickupSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=6)>  _
+        Public Property collectionRequestAddress() As address
+            Get
+                Return Me.collectionRequestAddressField
+            End Get
+            Set
+                Me.collectionRequestAddressField = value
+                Me.RaisePropertyChanged("collectionRequestAddress")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://dpd.com/common/service/types/ShipmentService/4.4")>  _
+    Partial Public Class notification
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        Private channelField As Integer
+
+        Private valueField As String
+
+        Private languageField As String
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property channel() As Integer
+            Get
+                Return Me.channelField
+            End Get
+            Set
+                Me.channelField = value
+                Me.RaisePropertyChanged("channel")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property value() As String
+            Get
+                Return Me.valueField
+            End Get
+            Set
+                Me.valueField = value
+                Me.RaisePropertyChanged("value")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property language() As String
+            Get
+                Return Me.languageField
+            End Get
+            Set
+                Me.languageField = value
+                Me.RaisePropertyChanged("language")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, Namespace:="http://dpd.com/common/service/types/ShipmentService/4.4")>  _
+    Partial Public Class storeOrdersResponse
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        Private orderResultField As storeOrdersResponseType
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property orderResult() As storeOrdersResponseType
+            Get
+                Return Me.orderResultField
+            End Get
+            Set
+                Me.orderResultField = value
+                Me.RaisePropertyChanged("orderResult")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://dpd.com/common/service/types/ShipmentService/4.4")>  _
+    Partial Public Class storeOrdersResponseType
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        Private outputField As outputType
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property output() As outputType
+            Get
+                Return Me.outputField
+            End Get
+            Set
+                Me.outputField = value
+                Me.RaisePropertyChanged("output")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(Namespace:="http://dpd.com/common/service/types/ShipmentService/4.4")>  _
+    Partial Public Class outputType
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        Private contentField As Byte()
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, DataType:="base64Binary", Order:=0)>  _
+        Public Property content() As Byte()
+            Get
+                Return Me.contentField
+            End Get
+            Set
+                Me.contentField = value
+                Me.RaisePropertyChanged("content")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, Namespace:="http://dpd.com/common/service/types/Authentication/2.0")>  _
+    Partial Public Class authenticationFault
+        Inherits Object
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        Private errorCodeField As String
+
+        Private errorMessageField As String
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property errorCode() As String
+            Get
+                Return Me.errorCodeField
+            End Get
+            Set
+                Me.errorCodeField = value
+                Me.RaisePropertyChanged("errorCode")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property errorMessage() As String
+            Get
+                Return Me.errorMessageField
+            End Get
+            Set
+                Me.errorMessageField = value
+                Me.RaisePropertyChanged("errorMessage")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
+    End Class
 End Namespace
