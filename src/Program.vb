@@ -227,9 +227,11 @@ Module Program
 
 
                 Dim inhaltsvariable As String = ""
-                ' The returned object and message are not used here, so a failed booking ends the
-                ' tool normally without writing any message.
+                ' A failed booking writes the service's message, or else the exception text, to
+                ' standard error and ends the tool with exit code 1.
                 dpdErrorObject(ex, inhaltsvariable)
+                Console.Error.WriteLine(If(inhaltsvariable = "", ex.Message, inhaltsvariable))
+                Environment.ExitCode = 1
 
             End Try
         End If

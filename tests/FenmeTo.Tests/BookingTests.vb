@@ -79,14 +79,14 @@ Public Class BookingTests
     End Sub
 
     <Fact>
-    Public Sub RefusedLoginEndsNormallyAndKeepsTheOldLabel()
+    Public Sub RefusedLoginFailsAndKeepsTheOldLabel()
         Dim folder As String = NewFolder()
         Dim lines As String() = CType(Parcel.Clone(), String())
         lines(0) = "wrong"
         Directory.CreateDirectory(folder)
         File.WriteAllText(Path.Combine(folder, "DPD_PDF.pdf"), "earlier label")
 
-        Assert.Equal(0, RunTool(lines, folder))
+        Assert.Equal(1, RunTool(lines, folder))
 
         Assert.Equal("earlier label", File.ReadAllText(Path.Combine(folder, "DPD_PDF.pdf")))
     End Sub
