@@ -57,8 +57,8 @@ Module Program
         ' The pickup date stays text and is passed on unchanged.
         Dim pickupDateInt As String = dpdParameterStorage(18)
 
-        ' The times go through Long and back to text, which drops leading zeros: "0800" is sent as
-        ' "800". Non-numeric values throw the same way as the weight.
+        ' The times go through Long and back to four-digit text, so "0800" is sent as "0800".
+        ' Non-numeric values throw the same way as the weight.
         Dim fromTime1 As Long = Convert.ToInt64(dpdParameterStorage(19))
         Dim toTime1 As Long = Convert.ToInt64(dpdParameterStorage(20))
 
@@ -177,8 +177,8 @@ Module Program
                 oneShipment(0).productAndServiceData.pickup.tourSpecified = True
                 oneShipment(0).productAndServiceData.pickup.date = pickupDateInt
                 oneShipment(0).productAndServiceData.pickup.dateSpecified = True
-                oneShipment(0).productAndServiceData.pickup.fromTime1 = CStr(fromTime1)
-                oneShipment(0).productAndServiceData.pickup.toTime1 = CStr(toTime1)
+                oneShipment(0).productAndServiceData.pickup.fromTime1 = fromTime1.ToString("0000")
+                oneShipment(0).productAndServiceData.pickup.toTime1 = toTime1.ToString("0000")
                 oneShipment(0).productAndServiceData.pickup.extraPickup = 1
                 oneShipment(0).productAndServiceData.pickup.extraPickupSpecified = True
 
