@@ -55,7 +55,7 @@ Module Program
         Dim recipientCity As String = dpdParameterStorage(16)
         Dim recipientPhone As String = dpdParameterStorage(17)
         ' The pickup date stays text and is passed on unchanged.
-        Dim pickupDateInt As String = dpdParameterStorage(18)
+        Dim pickupDate As String = dpdParameterStorage(18)
 
         ' The times go through Long and back to four-digit text, so "0800" is sent as "0800".
         ' Non-numeric values throw the same way as the weight.
@@ -175,7 +175,7 @@ Module Program
                 oneShipment(0).productAndServiceData.pickup.quantity = 1
                 oneShipment(0).productAndServiceData.pickup.quantitySpecified = True
                 oneShipment(0).productAndServiceData.pickup.tourSpecified = True
-                oneShipment(0).productAndServiceData.pickup.date = pickupDateInt
+                oneShipment(0).productAndServiceData.pickup.date = pickupDate
                 oneShipment(0).productAndServiceData.pickup.dateSpecified = True
                 oneShipment(0).productAndServiceData.pickup.fromTime1 = fromTime1.ToString("0000")
                 oneShipment(0).productAndServiceData.pickup.toTime1 = toTime1.ToString("0000")
@@ -226,11 +226,11 @@ Module Program
             Catch ex As Exception
 
 
-                Dim inhaltsvariable As String = ""
+                Dim coreErrorMessage As String = ""
                 ' A failed booking writes the service's message, or else the exception text, to
                 ' standard error and ends the tool with exit code 1.
-                dpdErrorObject(ex, inhaltsvariable)
-                Console.Error.WriteLine(If(inhaltsvariable = "", ex.Message, inhaltsvariable))
+                dpdErrorObject(ex, coreErrorMessage)
+                Console.Error.WriteLine(If(coreErrorMessage = "", ex.Message, coreErrorMessage))
                 Environment.ExitCode = 1
 
             End Try
@@ -270,9 +270,9 @@ Module Program
             If dpdErrorTyp = True AndAlso (dpdExeption.Message.ToString() = "" Or dpdExeption.Message.ToString() = "Fault occured") Then
                 Dim myDetail = dpdExeption.GetType.GetProperty("Detail").GetValue(dpdExeption, Nothing)
                 If myDetail.GetType.GetProperty("InnerText").GetValue(myDetail, Nothing) IsNot Nothing Then
-                    Dim internaltekst7 = myDetail.GetType.GetProperty("InnerText").GetValue(myDetail, Nothing)
-                    If internaltekst7 IsNot Nothing Then
-                        If internaltekst7.ToString > "" Then
+                    Dim innerText = myDetail.GetType.GetProperty("InnerText").GetValue(myDetail, Nothing)
+                    If innerText IsNot Nothing Then
+                        If innerText.ToString > "" Then
                             errorObject = myDetail
                         End If
                     End If
