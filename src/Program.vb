@@ -4,10 +4,8 @@ Imports System.Text
 Module Program
     Sub Main(args As String())
         ' GetCommandLineArgs(0) is the executable path, so index 1 is the first argument, the
-        ' folder. It throws IndexOutOfRangeException when the tool is started without one. Only
-        ' path(0) is read afterwards.
-        Dim path As String() = {Environment.GetCommandLineArgs(1), Nothing, Nothing}
-        storeOrders_DPD_CLASSIC_Predict(path(0))
+        ' folder. It throws IndexOutOfRangeException when the tool is started without one.
+        storeOrders_DPD_CLASSIC_Predict(Environment.GetCommandLineArgs(1))
     End Sub
 
     ''' <summary>
@@ -179,7 +177,7 @@ Module Program
                 oneShipment(0).productAndServiceData.pickup.dateSpecified = True
                 oneShipment(0).productAndServiceData.pickup.fromTime1 = fromTime1.ToString("0000")
                 oneShipment(0).productAndServiceData.pickup.toTime1 = toTime1.ToString("0000")
-                oneShipment(0).productAndServiceData.pickup.extraPickup = 1
+                oneShipment(0).productAndServiceData.pickup.extraPickup = True
                 oneShipment(0).productAndServiceData.pickup.extraPickupSpecified = True
 
                 ' collection request address
@@ -211,17 +209,14 @@ Module Program
                 ' Only element 0 is taken, so the order holds exactly this one shipment.
                 orderData44.order(0) = oneShipment(0)
 
-                Dim answer57 As ShipmentService44.storeOrdersResponse = New ShipmentService44.storeOrdersResponse()
-
-                Dim datentyp As Object
+                Dim pdfContent As Byte()
                 ' A response without orderResult or output raises NullReferenceException, which
-                ' the Catch below takes, so no PDF is written. content is held as Object and must
-                ' be a Byte array at run time, or the conversion in WriteAllBytes throws.
-                datentyp = client.storeOrders(auth44, orderData44).orderResult.output.content
+                ' the Catch below takes, so no PDF is written.
+                pdfContent = client.storeOrders(auth44, orderData44).orderResult.output.content
 
                 ' An existing DPD_PDF.pdf is overwritten. If the booking fails, a file from an
                 ' earlier run is left in place.
-                File.WriteAllBytes(path & "\DPD_PDF.pdf", datentyp)
+                File.WriteAllBytes(path & "\DPD_PDF.pdf", pdfContent)
 
             Catch ex As Exception
 
@@ -267,7 +262,7 @@ Module Program
         Try
             ' Runs only for a detected fault whose message is empty or exactly "Fault occured".
             ' The detail is then returned only if it exposes non-empty InnerText.
-            If dpdErrorTyp = True AndAlso (dpdExeption.Message.ToString() = "" Or dpdExeption.Message.ToString() = "Fault occured") Then
+            If dpdErrorTyp = True AndAlso (dpdExeption.Message = "" Or dpdExeption.Message = "Fault occured") Then
                 Dim myDetail = dpdExeption.GetType.GetProperty("Detail").GetValue(dpdExeption, Nothing)
                 If myDetail.GetType.GetProperty("InnerText").GetValue(myDetail, Nothing) IsNot Nothing Then
                     Dim innerText = myDetail.GetType.GetProperty("InnerText").GetValue(myDetail, Nothing)
@@ -284,9 +279,9 @@ Module Program
 
         ' getCoreErrorMessage keeps the caller's value when the message is empty or contains
         ' "Fault occured". This contains test is broader than the exact match above.
-        If dpdExeption.Message.ToString.Length > 0 Then
-            If dpdExeption.Message.ToString.Contains("Fault occured") = False Then
-                getCoreErrorMessage = dpdExeption.Message.ToString
+        If dpdExeption.Message.Length > 0 Then
+            If dpdExeption.Message.Contains("Fault occured") = False Then
+                getCoreErrorMessage = dpdExeption.Message
             End If
         End If
         Return errorObject
